@@ -189,14 +189,11 @@ Public Class Form5
             Case 47
                 pan = "1355"
                 RGBp = Color.FromArgb(252, 206, 135)
-            ' The labels "328" and "3285" used at Cases 48 and 49 occur again at Cases 386 and 388
-            ' with other colours. A text search of the list always finds the first occurrence, the
-            ' one at positions 48 and 49.
             Case 48
-                pan = "328"
+                pan = "136"
                 RGBp = Color.FromArgb(252, 191, 73)
             Case 49
-                pan = "3285"
+                pan = "1365"
                 RGBp = Color.FromArgb(252, 186, 94)
             Case 50
                 pan = "137"
@@ -1206,9 +1203,6 @@ Public Class Form5
             Case 385
                 pan = "3278"
                 RGBp = Color.FromArgb(0, 155, 132)
-            ' Same label as Case 48. Selecting by text finds the earlier list item, so the
-            ' selection and numep move to that position (see the note in cerca where SelectedItem
-            ' is set).
             Case 386
                 pan = "328"
                 RGBp = Color.FromArgb(0, 119, 112)

@@ -90,6 +90,25 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub PantoneEntriesWithNearLabelsKeepTheirOwnColour()
+        Ui.Run(Sub()
+                   Dim pantone = Ui.Open(forms.Form5)
+                   Dim picks As New Dictionary(Of Integer, String) From {
+                       {385, "328 0 119 112"}, {387, "3285 0 153 135"}, {47, "136 252 191 73"}, {48, "1365 252 186 94"}}
+                   Dim shown = Function() String.Join(" ", pantone.pan, pantone.TextBox2.Text, pantone.TextBox3.Text, pantone.TextBox4.Text)
+                   For Each index In picks.Keys
+                       pantone.ComboBox1.SelectedIndex = index
+                       Assert.Equal(picks(index), shown())
+                       Assert.Equal(index + 1, pantone.HScrollBar1.Value)
+                       pantone.HScrollBar1.Value = 1
+                       pantone.HScrollBar1.Value = index + 1
+                       Assert.Equal(picks(index), shown())
+                       Assert.Equal(index, pantone.ComboBox1.SelectedIndex)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HelpSpeaksTheChosenLanguageAndCloseClosesTheScreen()
         Ui.Run(Sub()
                    Dim captions As New Dictionary(Of Form, String) From {
