@@ -16,10 +16,9 @@ Public Class MenuTests
     <Fact>
     Public Sub EachButtonOpensItsScreenAsADialog()
         Ui.Run(Sub()
-                   Dim forms = Global.TotalColor.My.MyProject.Forms
                    Dim screens As New Dictionary(Of Control, Form) From {
-                       {Ui.Menu.PictureBox1, forms.Form1}, {Ui.Menu.PictureBox4, forms.Form2},
-                       {Ui.Menu.PictureBox2, forms.Form3}, {Ui.Menu.PictureBox5, forms.Form5}}
+                       {Ui.Menu.PictureBox1, Ui.Forms.Form1}, {Ui.Menu.PictureBox4, Ui.Forms.Form2},
+                       {Ui.Menu.PictureBox2, Ui.Forms.Form3}, {Ui.Menu.PictureBox5, Ui.Forms.Form5}}
                    For Each button In screens.Keys
                        Dim modal As Boolean
                        Dim shown = Ui.Modals(Sub() Ui.Raise(button, "OnMouseUp"), Sub(f) modal = f.Modal)
@@ -32,19 +31,18 @@ Public Class MenuTests
     <Fact>
     Public Sub LanguageSwitchReachesTheScreens()
         Ui.Run(Sub()
-                   Dim forms = Global.TotalColor.My.MyProject.Forms
                    Ui.Raise(Ui.Menu.PictureBox16, "OnClick")
                    Assert.Equal({0, 1}, {Ui.Menu.it, Ui.Menu.ing})
-                   Dim ral = Ui.Open(forms.Form1)
+                   Dim ral = Ui.Open(Ui.Forms.Form1)
                    ral.ComboBox2.SelectedIndex = 26
                    Assert.Equal({"2000", "Yellow orange"}, {ral.ral, ral.TextBox5.Text})
-                   Dim html = Ui.Open(forms.Form3)
+                   Dim html = Ui.Open(Ui.Forms.Form3)
                    Assert.Equal({"#ForeCol.", "#BakCol."}, {html.Label2.Text, html.Label1.Text})
 
                    Ui.Raise(Ui.Menu.PictureBox15, "OnClick")
                    Assert.Equal({1, 0}, {Ui.Menu.it, Ui.Menu.ing})
                    ral.Close()
-                   ral = Ui.Open(forms.Form1)
+                   ral = Ui.Open(Ui.Forms.Form1)
                    ral.ComboBox2.SelectedIndex = 26
                    Assert.Equal("Arancio giallo", ral.TextBox5.Text)
                End Sub)

@@ -1,11 +1,9 @@
 Public Class ScreenTests
 
-    Private ReadOnly forms As Global.TotalColor.My.MyProject.MyForms = Global.TotalColor.My.MyProject.Forms
-
     <Fact>
     Public Sub RalListAndScrollBarShowTheSameColour()
         Ui.Run(Sub()
-                   Dim ral = Ui.Open(forms.Form1)
+                   Dim ral = Ui.Open(Ui.Forms.Form1)
                    ral.ComboBox2.SelectedIndex = 26
                    Assert.Equal({"2000", " 221", " 113", " 0", "#DD7100", "Arancio giallo"},
                                 {ral.ral, ral.TextBox1.Text, ral.TextBox2.Text, ral.TextBox3.Text, ral.TextBox4.Text, ral.TextBox5.Text})
@@ -21,7 +19,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub MixerShowsTheCodeAndSwapsRgbWithCmy()
         Ui.Run(Sub()
-                   Dim mixer = Ui.Open(forms.Form2)
+                   Dim mixer = Ui.Open(Ui.Forms.Form2)
                    mixer.TrackBar1.Value = 255
                    mixer.TrackBar2.Value = 10
                    Assert.Equal("#FF0A00", mixer.TextBox8.Text)
@@ -43,7 +41,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub HtmlCodesColourTheSwatches()
         Ui.Run(Sub()
-                   Dim html = Ui.Open(forms.Form3)
+                   Dim html = Ui.Open(Ui.Forms.Form3)
                    html.TextBox3.Text = "FF8000"
                    Ui.Raise(html.PictureBox6, "OnMouseUp")
                    Assert.Equal(Color.FromArgb(255, 128, 0), html.PictureBox2.BackColor)
@@ -57,7 +55,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub HtmlRejectsAWrongCodeAndChangesNothing()
         Ui.Run(Sub()
-                   Dim html = Ui.Open(forms.Form3)
+                   Dim html = Ui.Open(Ui.Forms.Form3)
                    For Each bad In {"FF80", "FF800G"}
                        For Each apply As Control In {html.PictureBox3, html.PictureBox6}
                            html.TextBox2.Text = bad
@@ -78,7 +76,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub PantoneListAndScrollBarAgree()
         Ui.Run(Sub()
-                   Dim pantone = Ui.Open(forms.Form5)
+                   Dim pantone = Ui.Open(Ui.Forms.Form5)
                    pantone.ComboBox1.SelectedItem = "186"
                    Assert.Equal({"206", "17", "38", "#CE1126"}, {pantone.TextBox2.Text, pantone.TextBox3.Text, pantone.TextBox4.Text, pantone.TextBox5.Text})
                    Assert.Equal(Color.FromArgb(206, 17, 38), pantone.PictureBox1.BackColor)
@@ -92,7 +90,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub PantoneEntriesWithNearLabelsKeepTheirOwnColour()
         Ui.Run(Sub()
-                   Dim pantone = Ui.Open(forms.Form5)
+                   Dim pantone = Ui.Open(Ui.Forms.Form5)
                    Dim picks As New Dictionary(Of Integer, String) From {
                        {385, "328 0 119 112"}, {387, "3285 0 153 135"}, {47, "136 252 191 73"}, {48, "1365 252 186 94"}}
                    Dim shown = Function() String.Join(" ", pantone.pan, pantone.TextBox2.Text, pantone.TextBox3.Text, pantone.TextBox4.Text)
@@ -112,7 +110,7 @@ Public Class ScreenTests
     Public Sub HelpSpeaksTheChosenLanguageAndCloseClosesTheScreen()
         Ui.Run(Sub()
                    Dim captions As New Dictionary(Of Form, String) From {
-                       {forms.Form1, "RAL"}, {forms.Form2, "RGB - CMY"}, {forms.Form3, "#HTML"}, {forms.Form5, "Pantone"}}
+                       {Ui.Forms.Form1, "RAL"}, {Ui.Forms.Form2, "RGB - CMY"}, {Ui.Forms.Form3, "#HTML"}, {Ui.Forms.Form5, "Pantone"}}
                    For Each screen In captions.Keys
                        Dim help = screen.Controls(If(TypeOf screen Is Global.TotalColor.Form3, "PictureBox8", "PictureBox3"))
                        Dim close = screen.Controls(If(TypeOf screen Is Global.TotalColor.Form3, "PictureBox7", "PictureBox2"))

@@ -45,9 +45,16 @@ Friend Module Ui
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
+    ''' <summary>The program's default form instances, as the menu and the screens reach them.</summary>
+    ReadOnly Property Forms As Global.TotalColor.My.MyProject.MyForms
+        Get
+            Return Global.TotalColor.My.MyProject.Forms
+        End Get
+    End Property
+
     ReadOnly Property Menu As Global.TotalColor.Form6
         Get
-            Return Global.TotalColor.My.MyProject.Forms.Form6
+            Return Forms.Form6
         End Get
     End Property
 
