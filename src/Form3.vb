@@ -218,7 +218,9 @@ Public Class Form3
             MessageBox.Show("The input value needs to be composed by valid, hexadecimal numbers.", "Error")
             Exit Sub
         End If
-        ' Only TextBox2 (background) is checked here, but converti parses TextBox3 as well.
+        ' converti parses TextBox3 (foreground) as well. If it holds no valid code, it goes back to
+        ' the last one applied, so that only the background changes.
+        If Not TextBox3.Text Like "[0-9A-Fa-f][0-9A-Fa-f][0-9A-Fa-f][0-9A-Fa-f][0-9A-Fa-f][0-9A-Fa-f]" Then TextBox3.Text = tprimo
         converti()
     End Sub
 
@@ -258,6 +260,8 @@ Public Class Form3
             MessageBox.Show("The input value needs to be composed by valid, hexadecimal numbers.", "Error")
             Exit Sub
         End If
+        ' The same for TextBox2 (background), so that only the foreground changes.
+        If Not TextBox2.Text Like "[0-9A-Fa-f][0-9A-Fa-f][0-9A-Fa-f][0-9A-Fa-f][0-9A-Fa-f][0-9A-Fa-f]" Then TextBox2.Text = tsfondo
         converti()
     End Sub
 

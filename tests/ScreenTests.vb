@@ -49,6 +49,15 @@ Public Class ScreenTests
                    Ui.Raise(html.PictureBox3, "OnMouseUp")
                    Assert.Equal(Color.FromArgb(0, 255, 128), html.PictureBox1.BackColor)
                    Assert.Equal({"255 128 0", "0 255 128"}, {html.TextBox4.Text, html.TextBox5.Text})
+
+                   html.TextBox3.Text = "FF80"
+                   html.TextBox2.Text = "0000FF"
+                   Ui.Raise(html.PictureBox3, "OnMouseUp")
+                   html.TextBox2.Text = "FF800G"
+                   html.TextBox3.Text = "00FF00"
+                   Ui.Raise(html.PictureBox6, "OnMouseUp")
+                   Assert.Equal({Color.Blue.ToArgb(), Color.Lime.ToArgb()}, {html.PictureBox1.BackColor.ToArgb(), html.PictureBox2.BackColor.ToArgb()})
+                   Assert.Equal({"0000FF", "0 0 255"}, {html.TextBox2.Text, html.TextBox5.Text})
                End Sub)
     End Sub
 
