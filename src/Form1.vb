@@ -1449,60 +1449,60 @@ Public Class Form1
     ''' the outer size of the form, not ClientSize.
     ''' </summary>
     Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
-        Dim x1 As Integer
-        Dim x2 As Integer
-        Dim x4 As Integer
-        Dim x5 As Integer
-        Dim q As Integer
+        Dim portraitY As Integer
+        Dim landscapeX As Integer
+        Dim landscapeY As Integer
+        Dim portraitX As Integer
+        Dim w As Integer
         Dim h As Integer
-        q = Me.Width
+        w = Me.Width
         h = Me.Height
         ' "/" divides as floating point, and assigning to an Integer rounds half to even. A width
         ' of 240 gives 1. A width of 359 gives 1.4958, which rounds to 1. A width of 360 gives
         ' 1.5, which rounds to 2. A width of 600 gives 2.5, which also rounds to 2. Below half the
         ' base (for example, a width of 100 gives 0.4167, which rounds to 0) the factor is 0, and
         ' every control in that direction is placed at coordinate 0.
-        x5 = q / 240
-        x1 = h / 268
-        x2 = q / 320
-        x4 = h / 188
+        portraitX = w / 240
+        portraitY = h / 268
+        landscapeX = w / 320
+        landscapeY = h / 188
         ' The orientation comes from the primary screen's bounds, not from the form's own shape. A
         ' form resized on a landscape screen always gets the landscape layout.
         If Screen.PrimaryScreen.Bounds.Height > Screen.PrimaryScreen.Bounds.Width Then
-            TextBox6.Location = New Point(1 * x5, 1 * x1)
-            PictureBox1.Location = New Point(4 * x5, 4 * x1)
-            Label2.Location = New Point(137 * x5, 85 * x1)
-            ComboBox2.Location = New Point(137 * x5, 104 * x1)
-            HScrollBar1.Location = New Point(137 * x5, 127 * x1)
-            Label3.Location = New Point(4 * x5, 85 * x1)
-            TextBox1.Location = New Point(4 * x5, 102 * x1)
-            TextBox2.Location = New Point(39 * x5, 102 * x1)
-            TextBox3.Location = New Point(74 * x5, 102 * x1)
-            Label4.Location = New Point(4 * x5, 127 * x1)
-            Label5.Location = New Point(3 * x5, 166 * x1)
-            TextBox4.Location = New Point(3 * x5, 144 * x1)
-            TextBox5.Location = New Point(4 * x5, 183 * x1)
-            PictureBox2.Location = New Point(4 * x5, 230 * x1)
-            PictureBox3.Location = New Point(210 * x5, 230 * x1)
+            TextBox6.Location = New Point(1 * portraitX, 1 * portraitY)
+            PictureBox1.Location = New Point(4 * portraitX, 4 * portraitY)
+            Label2.Location = New Point(137 * portraitX, 85 * portraitY)
+            ComboBox2.Location = New Point(137 * portraitX, 104 * portraitY)
+            HScrollBar1.Location = New Point(137 * portraitX, 127 * portraitY)
+            Label3.Location = New Point(4 * portraitX, 85 * portraitY)
+            TextBox1.Location = New Point(4 * portraitX, 102 * portraitY)
+            TextBox2.Location = New Point(39 * portraitX, 102 * portraitY)
+            TextBox3.Location = New Point(74 * portraitX, 102 * portraitY)
+            Label4.Location = New Point(4 * portraitX, 127 * portraitY)
+            Label5.Location = New Point(3 * portraitX, 166 * portraitY)
+            TextBox4.Location = New Point(3 * portraitX, 144 * portraitY)
+            TextBox5.Location = New Point(4 * portraitX, 183 * portraitY)
+            PictureBox2.Location = New Point(4 * portraitX, 230 * portraitY)
+            PictureBox3.Location = New Point(210 * portraitX, 230 * portraitY)
         Else
             ' Landscape layout. The RGB boxes move to the right, and the HTML code sits on the
             ' left under its label. The right edge is TextBox3 at 287 plus its 29 width, which is
             ' 316 and fits the 320 base.
-            TextBox6.Location = New Point(41 * x2, 1 * x4)
-            PictureBox1.Location = New Point(44 * x2, 4 * x4)
-            Label2.Location = New Point(109 * x2, 85 * x4)
-            ComboBox2.Location = New Point(109 * x2, 104 * x4)
-            HScrollBar1.Location = New Point(109 * x2, 127 * x4)
-            Label3.Location = New Point(217 * x2, 85 * x4)
-            TextBox1.Location = New Point(220 * x2, 106 * x4)
-            TextBox2.Location = New Point(253 * x2, 106 * x4)
-            TextBox3.Location = New Point(287 * x2, 106 * x4)
-            Label5.Location = New Point(44 * x2, 146 * x4)
-            TextBox5.Location = New Point(44 * x2, 163 * x4)
-            Label4.Location = New Point(4 * x2, 89 * x4)
-            TextBox4.Location = New Point(3 * x2, 106 * x4)
-            PictureBox2.Location = New Point(4 * x2, 143 * x4)
-            PictureBox3.Location = New Point(290 * x2, 143 * x4)
+            TextBox6.Location = New Point(41 * landscapeX, 1 * landscapeY)
+            PictureBox1.Location = New Point(44 * landscapeX, 4 * landscapeY)
+            Label2.Location = New Point(109 * landscapeX, 85 * landscapeY)
+            ComboBox2.Location = New Point(109 * landscapeX, 104 * landscapeY)
+            HScrollBar1.Location = New Point(109 * landscapeX, 127 * landscapeY)
+            Label3.Location = New Point(217 * landscapeX, 85 * landscapeY)
+            TextBox1.Location = New Point(220 * landscapeX, 106 * landscapeY)
+            TextBox2.Location = New Point(253 * landscapeX, 106 * landscapeY)
+            TextBox3.Location = New Point(287 * landscapeX, 106 * landscapeY)
+            Label5.Location = New Point(44 * landscapeX, 146 * landscapeY)
+            TextBox5.Location = New Point(44 * landscapeX, 163 * landscapeY)
+            Label4.Location = New Point(4 * landscapeX, 89 * landscapeY)
+            TextBox4.Location = New Point(3 * landscapeX, 106 * landscapeY)
+            PictureBox2.Location = New Point(4 * landscapeX, 143 * landscapeY)
+            PictureBox3.Location = New Point(290 * landscapeX, 143 * landscapeY)
         End If
     End Sub
 
