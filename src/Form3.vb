@@ -114,7 +114,7 @@ Public Class Form3
         TextBox2.Text = "000000"
         TextBox3.Text = "FFFFFF"
 
-        Converti()
+        converti()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -124,17 +124,17 @@ Public Class Form3
     ''' <summary>
     ''' Each layout position is multiplied by a scale factor computed from the current size.
     ''' Assigning the Double result of "/" to an Integer rounds it. For example, width 480 gives
-    ''' ratioX 2, width 300 gives 1, and width 240 gives f = 0.75, which rounds to 1. Widths below
-    ''' 120 give ratioX 0.
+    ''' ratioX 2, width 300 gives 1, and width 240 gives ratioXv = 0.75, which rounds to 1. Widths
+    ''' below 120 give ratioX 0.
     ''' </summary>
     Private Sub Form3_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         Dim ratioX As Integer, ratioY As Integer, ratioYv As Integer
-        Dim f As Integer, larghezza As Integer, altezza As Integer
+        Dim ratioXv As Integer, larghezza As Integer, altezza As Integer
         larghezza = Me.Width
         altezza = Me.Height
         ratioX = larghezza / 240
         ratioY = altezza / 268
-        f = larghezza / 320
+        ratioXv = larghezza / 320
         ratioYv = altezza / 188
         ' A portrait screen uses the 240x268 base. Otherwise the landscape base of 320 wide and
         ' 188 high is used.
@@ -160,22 +160,22 @@ Public Class Form3
         Else
 
             '" Misure verticali "
-            TextBox1.Location = New Point(43 * f, 3 * ratioYv)
-            PictureBox1.Location = New Point(46 * f, 6 * ratioYv)
-            PictureBox2.Location = New Point(111 * f, 38 * ratioYv)
-            PictureBox7.Location = New Point(4 * f, 4 * ratioYv)
-            PictureBox8.Location = New Point(291 * f, 4 * ratioYv)
-            Label2.Location = New Point(40 * f, 125 * ratioYv)
-            Label1.Location = New Point(221 * f, 126 * ratioYv)
-            Label3.Location = New Point(141 * f, 167 * ratioYv)
-            TextBox3.Location = New Point(40 * f, 144 * ratioYv)
-            TextBox2.Location = New Point(224 * f, 144 * ratioYv)
-            TextBox4.Location = New Point(34 * f, 167 * ratioYv)
-            TextBox5.Location = New Point(217 * f, 167 * ratioYv)
-            PictureBox3.Location = New Point(164 * f, 144 * ratioYv)
-            PictureBox4.Location = New Point(164 * f, 144 * ratioYv)
-            PictureBox5.Location = New Point(105 * f, 144 * ratioYv)
-            PictureBox6.Location = New Point(105 * f, 144 * ratioYv)
+            TextBox1.Location = New Point(43 * ratioXv, 3 * ratioYv)
+            PictureBox1.Location = New Point(46 * ratioXv, 6 * ratioYv)
+            PictureBox2.Location = New Point(111 * ratioXv, 38 * ratioYv)
+            PictureBox7.Location = New Point(4 * ratioXv, 4 * ratioYv)
+            PictureBox8.Location = New Point(291 * ratioXv, 4 * ratioYv)
+            Label2.Location = New Point(40 * ratioXv, 125 * ratioYv)
+            Label1.Location = New Point(221 * ratioXv, 126 * ratioYv)
+            Label3.Location = New Point(141 * ratioXv, 167 * ratioYv)
+            TextBox3.Location = New Point(40 * ratioXv, 144 * ratioYv)
+            TextBox2.Location = New Point(224 * ratioXv, 144 * ratioYv)
+            TextBox4.Location = New Point(34 * ratioXv, 167 * ratioYv)
+            TextBox5.Location = New Point(217 * ratioXv, 167 * ratioYv)
+            PictureBox3.Location = New Point(164 * ratioXv, 144 * ratioYv)
+            PictureBox4.Location = New Point(164 * ratioXv, 144 * ratioYv)
+            PictureBox5.Location = New Point(105 * ratioXv, 144 * ratioYv)
+            PictureBox6.Location = New Point(105 * ratioXv, 144 * ratioYv)
 
         End If
     End Sub
